@@ -469,7 +469,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub RadioButton6_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
+    Private Sub RadioButton6_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
         If RadioButton6.Checked Then
             Label47.Text = "sq m"
             Label48.Text = "m"
