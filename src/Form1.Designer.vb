@@ -371,7 +371,6 @@ Partial Class Form1
         Me.Label22.Location = New Point(845, 15)
         Me.Label22.Name = "Label22"
         Me.Label22.AutoSize = True
-        Me.Label22.Text = ""
         'Label21
         Me.Label21.Location = New Point(720, 39)
         Me.Label21.Name = "Label21"
@@ -381,7 +380,6 @@ Partial Class Form1
         Me.Label20.Location = New Point(845, 39)
         Me.Label20.Name = "Label20"
         Me.Label20.AutoSize = True
-        Me.Label20.Text = ""
         'Label16
         Me.Label16.Location = New Point(720, 63)
         Me.Label16.Name = "Label16"
@@ -391,7 +389,6 @@ Partial Class Form1
         Me.Label17.Location = New Point(845, 63)
         Me.Label17.Name = "Label17"
         Me.Label17.AutoSize = True
-        Me.Label17.Text = ""
         'Label18
         Me.Label18.Location = New Point(720, 87)
         Me.Label18.Name = "Label18"
@@ -401,7 +398,6 @@ Partial Class Form1
         Me.Label19.Location = New Point(845, 87)
         Me.Label19.Name = "Label19"
         Me.Label19.AutoSize = True
-        Me.Label19.Text = ""
         'Label27
         Me.Label27.Location = New Point(720, 111)
         Me.Label27.Name = "Label27"
@@ -411,7 +407,6 @@ Partial Class Form1
         Me.Label26.Location = New Point(845, 111)
         Me.Label26.Name = "Label26"
         Me.Label26.AutoSize = True
-        Me.Label26.Text = ""
         'Label25
         Me.Label25.Location = New Point(720, 135)
         Me.Label25.Name = "Label25"
@@ -421,7 +416,6 @@ Partial Class Form1
         Me.Label24.Location = New Point(845, 135)
         Me.Label24.Name = "Label24"
         Me.Label24.AutoSize = True
-        Me.Label24.Text = ""
         'Label31
         Me.Label31.Location = New Point(720, 159)
         Me.Label31.Name = "Label31"
@@ -431,7 +425,6 @@ Partial Class Form1
         Me.Label30.Location = New Point(845, 159)
         Me.Label30.Name = "Label30"
         Me.Label30.AutoSize = True
-        Me.Label30.Text = ""
         'Label29
         Me.Label29.Location = New Point(720, 183)
         Me.Label29.Name = "Label29"
@@ -441,7 +434,6 @@ Partial Class Form1
         Me.Label28.Location = New Point(845, 183)
         Me.Label28.Name = "Label28"
         Me.Label28.AutoSize = True
-        Me.Label28.Text = ""
         'Label33
         Me.Label33.Location = New Point(720, 207)
         Me.Label33.Name = "Label33"
@@ -451,7 +443,6 @@ Partial Class Form1
         Me.Label32.Location = New Point(845, 207)
         Me.Label32.Name = "Label32"
         Me.Label32.AutoSize = True
-        Me.Label32.Text = ""
         'Label39
         Me.Label39.Location = New Point(720, 231)
         Me.Label39.Name = "Label39"
@@ -461,7 +452,6 @@ Partial Class Form1
         Me.Label38.Location = New Point(845, 231)
         Me.Label38.Name = "Label38"
         Me.Label38.AutoSize = True
-        Me.Label38.Text = ""
         'Label37
         Me.Label37.Location = New Point(720, 255)
         Me.Label37.Name = "Label37"
@@ -471,7 +461,6 @@ Partial Class Form1
         Me.Label36.Location = New Point(845, 255)
         Me.Label36.Name = "Label36"
         Me.Label36.AutoSize = True
-        Me.Label36.Text = ""
         'Label43
         Me.Label43.Location = New Point(720, 279)
         Me.Label43.Name = "Label43"
@@ -481,7 +470,6 @@ Partial Class Form1
         Me.Label42.Location = New Point(845, 279)
         Me.Label42.Name = "Label42"
         Me.Label42.AutoSize = True
-        Me.Label42.Text = ""
         'Label41
         Me.Label41.Location = New Point(720, 303)
         Me.Label41.Name = "Label41"
@@ -491,7 +479,6 @@ Partial Class Form1
         Me.Label40.Location = New Point(845, 303)
         Me.Label40.Name = "Label40"
         Me.Label40.AutoSize = True
-        Me.Label40.Text = ""
         'Label45
         Me.Label45.Location = New Point(720, 327)
         Me.Label45.Name = "Label45"
@@ -501,7 +488,6 @@ Partial Class Form1
         Me.Label44.Location = New Point(845, 327)
         Me.Label44.Name = "Label44"
         Me.Label44.AutoSize = True
-        Me.Label44.Text = ""
         'Label51
         Me.Label51.Location = New Point(720, 359)
         Me.Label51.Name = "Label51"
@@ -538,7 +524,6 @@ Partial Class Form1
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
-
 
     Friend WithEvents Label34 As System.Windows.Forms.Label
     Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
