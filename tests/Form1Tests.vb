@@ -38,7 +38,9 @@ Public Class Form1Tests
             Assert.False(f.Label51.Visible)
             Assert.Equal("Length", f.Label37.Text)
             Assert.Equal("6.1 in", f.Label36.Text)
+            Dim firstPicture = f.PictureBox2.Image
             f.ComboBox1.SelectedIndex = 1
+            Assert.NotSame(firstPicture, f.PictureBox2.Image)
             Assert.Equal({"89 dB", "60W", "50 Hz - 20 kHz", "8 ohm", "8 in treated paper cone", "1 in coaxial dome", "2.8 kHz", "Open back", "Magnetic steel", "10.5 in", "9 lb", "EZ bracket kit"},
                          {f.Label22.Text, f.Label20.Text, f.Label17.Text, f.Label19.Text, f.Label26.Text, f.Label24.Text, f.Label30.Text, f.Label28.Text, f.Label32.Text, f.Label38.Text, f.Label40.Text, f.Label44.Text})
             Assert.Equal("taps=2-4-8-15-30.", f.Label34.Text)
