@@ -125,18 +125,18 @@ Public Class Form1
         Dim sp_num_cov_width As Double = Nothing
         Dim sp_actual_spacing As Double = Nothing
         Dim coverage_found As Double = Nothing
-        Dim visible_height As Double = Nothing
+        Dim ear_height As Double = Nothing
 
         If IsNumeric(speaker_height.Text) And IsNumeric(length.Text) And IsNumeric(room_width.Text) Then
             If RadioButton5.Checked Then
-                visible_height = 4
+                ear_height = 4
             Else
-                visible_height = 1.2
+                ear_height = 1.2
             End If
-            ' Coverage radius is (mounting height minus visible_height) times tan(half angle),
+            ' Coverage radius is (mounting height minus ear_height) times tan(half angle),
             ' rounded to 0.01, and 4 * Atan(1) is pi. Example: 12 ft with a 90 degree angle gives
             ' (12 - 4) * 1 = 8, so the area is about 201.1.
-            coverage_found = Math.Round(((CDbl(speaker_height.Text) - visible_height) * Math.Tan((sp_cov_angle / 2) * (4.0 * Math.Atan(1) / 180))) * 100) / 100
+            coverage_found = Math.Round(((CDbl(speaker_height.Text) - ear_height) * Math.Tan((sp_cov_angle / 2) * (4.0 * Math.Atan(1) / 180))) * 100) / 100
             area_coverage.Text = CStr((Math.Round((coverage_found * coverage_found * (4.0 * Math.Atan(1))) * 10)) / 10)
 
             If RadioButton5.Checked Then
