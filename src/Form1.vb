@@ -121,8 +121,8 @@ Public Class Form1
     ''' distances go to TextBox4 and TextBox3, and the spacing goes to TextBox6.
     ''' </summary>
     Private Sub doCoverage()
-        Dim sp_num_cov_length As Double = Nothing
-        Dim sp_num_cov_width As Double = Nothing
+        Dim sp_edge_dist_length As Double = Nothing
+        Dim sp_edge_dist_width As Double = Nothing
         Dim sp_actual_spacing As Double = Nothing
         Dim coverage_found As Double = Nothing
         Dim ear_height As Double = Nothing
@@ -168,12 +168,12 @@ Public Class Form1
                 ' The edge distance is the length left after (rows - 1) spacings, split between
                 ' both ends. Example: 45 - 2 * 16 = 13, so each end gets 6.5, which shows as 6 in
                 ' feet mode because halves round to even.
-                sp_num_cov_length = Math.Round((CDbl(length.Text) - (numrowslength - 1) * sp_actual_spacing) / 2)
+                sp_edge_dist_length = Math.Round((CDbl(length.Text) - (numrowslength - 1) * sp_actual_spacing) / 2)
             Else
-                sp_num_cov_length = Math.Round((((CDbl(length.Text) - (numrowslength - 1) * sp_actual_spacing) / 2) * 10)) / 10
+                sp_edge_dist_length = Math.Round((((CDbl(length.Text) - (numrowslength - 1) * sp_actual_spacing) / 2) * 10)) / 10
             End If
 
-            TextBox4.Text = CStr(sp_num_cov_length)
+            TextBox4.Text = CStr(sp_edge_dist_length)
 
             If CDbl(room_width.Text) / sp_actual_spacing - Math.Round(CDbl(room_width.Text) / sp_actual_spacing - 0.5) > 0.6 Then
                 numrowswidth = Math.Round(CDbl(room_width.Text) / sp_actual_spacing)
@@ -185,12 +185,12 @@ Public Class Form1
             TextBox2.Text = CStr(numrowswidth)
 
             If RadioButton5.Checked Then
-                sp_num_cov_width = Math.Round((CDbl(room_width.Text) - (numrowswidth - 1) * sp_actual_spacing) / 2)
+                sp_edge_dist_width = Math.Round((CDbl(room_width.Text) - (numrowswidth - 1) * sp_actual_spacing) / 2)
             Else
-                sp_num_cov_width = Math.Round((((CDbl(room_width.Text) - (numrowswidth - 1) * sp_actual_spacing) / 2) * 10)) / 10
+                sp_edge_dist_width = Math.Round((((CDbl(room_width.Text) - (numrowswidth - 1) * sp_actual_spacing) / 2) * 10)) / 10
             End If
 
-            TextBox3.Text = CStr(sp_num_cov_width)
+            TextBox3.Text = CStr(sp_edge_dist_width)
 
             num_speakers.Text = CStr(numrowslength * numrowswidth)
 
