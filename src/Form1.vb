@@ -208,7 +208,7 @@ Public Class Form1
     ''' This must follow doCoverage, which sets numrowslength and numrowswidth used for the total.
     ''' </summary>
     Private Sub doPower()
-        Dim maxOutputExceeded As Object = False
+        Dim maxOutputExceeded As Boolean = False
         Dim sp_assigned_pwr As Double = Nothing
         Dim sp_volume_adjust As Double = Nothing
         Dim sp_rev_volume As Double = Nothing
@@ -263,7 +263,7 @@ Public Class Form1
         End If
 
         'output to power
-        If CBool(maxOutputExceeded) Then
+        If maxOutputExceeded Then
             TextBox8.Text = "NA"
             TextBox7.Text = "NA"
             Exit Sub
