@@ -134,10 +134,10 @@ Public Class Form1
                 ear_height = 1.2
             End If
             ' Coverage radius is (mounting height minus ear_height) times tan(half angle),
-            ' rounded to 0.01, and 4 * Atan(1) is pi. Example: 12 ft with a 90 degree angle gives
+            ' rounded to 0.01. Example: 12 ft with a 90 degree angle gives
             ' (12 - 4) * 1 = 8, so the area is about 201.1.
-            coverage_found = Math.Round(((CDbl(speaker_height.Text) - ear_height) * Math.Tan((sp_cov_angle / 2) * (4.0 * Math.Atan(1) / 180))) * 100) / 100
-            area_coverage.Text = CStr((Math.Round((coverage_found * coverage_found * (4.0 * Math.Atan(1))) * 10)) / 10)
+            coverage_found = Math.Round(((CDbl(speaker_height.Text) - ear_height) * Math.Tan((sp_cov_angle / 2) * (Math.PI / 180))) * 100) / 100
+            area_coverage.Text = CStr((Math.Round((coverage_found * coverage_found * Math.PI) * 10)) / 10)
 
             If RadioButton5.Checked Then
                 ' Spacing keeps two decimals for the row math, even where the display rounds it.
