@@ -124,7 +124,7 @@ Public Class Form1
         Dim sp_edge_dist_length As Double = Nothing
         Dim sp_edge_dist_width As Double = Nothing
         Dim sp_actual_spacing As Double = Nothing
-        Dim coverage_found As Double = Nothing
+        Dim coverage_radius As Double = Nothing
         Dim ear_height As Double = Nothing
 
         If IsNumeric(speaker_height.Text) And IsNumeric(length.Text) And IsNumeric(room_width.Text) Then
@@ -136,16 +136,16 @@ Public Class Form1
             ' Coverage radius is (mounting height minus ear_height) times tan(half angle),
             ' rounded to 0.01. Example: 12 ft with a 90 degree angle gives
             ' (12 - 4) * 1 = 8, so the area is about 201.1.
-            coverage_found = Math.Round(((CDbl(speaker_height.Text) - ear_height) * Math.Tan((sp_cov_angle / 2) * (Math.PI / 180))) * 100) / 100
-            area_coverage.Text = CStr((Math.Round((coverage_found * coverage_found * Math.PI) * 10)) / 10)
+            coverage_radius = Math.Round(((CDbl(speaker_height.Text) - ear_height) * Math.Tan((sp_cov_angle / 2) * (Math.PI / 180))) * 100) / 100
+            area_coverage.Text = CStr((Math.Round((coverage_radius * coverage_radius * Math.PI) * 10)) / 10)
 
             If RadioButton5.Checked Then
                 ' Spacing keeps two decimals for the row math, even where the display rounds it.
                 ' Example: radius 8 with coverage_factor 2 gives 16.
-                sp_actual_spacing = Math.Round(coverage_found * coverage_factor * 100) / 100
+                sp_actual_spacing = Math.Round(coverage_radius * coverage_factor * 100) / 100
                 TextBox6.Text = CStr(Math.Round(sp_actual_spacing))
             Else
-                sp_actual_spacing = Math.Round(coverage_found * coverage_factor * 100) / 100
+                sp_actual_spacing = Math.Round(coverage_radius * coverage_factor * 100) / 100
                 TextBox6.Text = CStr(Math.Round(sp_actual_spacing * 10) / 10)
             End If
 
