@@ -102,7 +102,7 @@ Public Class Form1
             sp_tap4 = CDbl(dsSpeakers.Tables("speakers").Rows(ComboBox1.SelectedIndex)(38))
             sp_tap5 = CDbl(dsSpeakers.Tables("speakers").Rows(ComboBox1.SelectedIndex)(39))
         End If
-        Label34.Text = "taps=" & CStr(sp_tap1) & "-" & CStr(sp_tap2) & "-" & CStr(sp_tap3) & "-" & CStr(sp_tap4) & "-" & CStr(sp_tap5) & "."
+        Label34.Text = "taps=" & sp_tap1 & "-" & sp_tap2 & "-" & sp_tap3 & "-" & sp_tap4 & "-" & sp_tap5 & "."
     End Sub
 
     Private Sub doArea()
