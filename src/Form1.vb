@@ -348,9 +348,7 @@ Public Class Form1
         ' columns 23-24.
         sp_cov_angle = CDbl(dsSpeakers.Tables("speakers").Rows(ComboBox1.SelectedIndex)(2))
         sp_sensitivity = CDbl(dsSpeakers.Tables("speakers").Rows(ComboBox1.SelectedIndex)(1))
-        Dim oldImage As Image = PictureBox2.Image
         PictureBox2.Image = Image.FromFile(Replace(System.Reflection.Assembly.GetExecutingAssembly.Location, "Spec v3.0.exe", CStr(dsSpeakers.Tables("speakers").Rows(ComboBox1.SelectedIndex)(3))))
-        If oldImage IsNot Nothing Then oldImage.Dispose()
         doTaps()
         sp_max_pwr = CDbl(dsSpeakers.Tables("speakers").Rows(ComboBox1.SelectedIndex)(8))
         sp_min_ht = CDbl(dsSpeakers.Tables("speakers").Rows(ComboBox1.SelectedIndex)(23))
